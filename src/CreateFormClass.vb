@@ -22,16 +22,16 @@ Public Class CreateFormClass
     ''' from them. The clinical and form viewer settings below are instance fields, read only by
     ''' instance helpers.
     ''' </summary>
-    Shared iForm_DBServer As String = "203.0.113.10"
+    Shared iForm_DBServer As String = My.Settings.iForm_DBServer
     Shared iForm_DBPort As String = "3306"
     Shared iForm_DBName As String = "iformdb"
     Shared iForm_DBUser As String = "iform_user"
     Shared iForm_DBPass As String = "<iform-db-password>"
-    Dim Clinical_DBServer As String = "clinical-sql.example"
+    Dim Clinical_DBServer As String = My.Settings.Clinical_DBServer
     Dim Clinical_DBName As String = "Clinical"
     Dim Clinical_DBUser As String = "Clinical"
     Dim Clinical_DBPass As String = "<clinical-db-password>"
-    Dim FV_DBServer As String = "formviewer-sql.example"
+    Dim FV_DBServer As String = My.Settings.FV_DBServer
     Dim FV_DBName As String = "FormViewer"
     Dim FV_DBUser As String = "Clinical"
     Dim FV_DBPass As String = "<clinical-db-password>"
@@ -218,6 +218,7 @@ Public Class CreateFormClass
                 TokenImpersonationLevel.Impersonation
             rs.ChannelFactory.Credentials.Windows.ClientCredential =
                  CredentialCache.DefaultNetworkCredentials
+            rs.ClientCredentials.UserName.UserName = Environment.UserName
 
             '' Load the report
             Dim historyID As String = Nothing
@@ -294,7 +295,7 @@ Public Class CreateFormClass
         Catch ex As Exception
             ' The error entry is written through its own connection. The insert is not guarded, so
             ' a failure while logging propagates to the caller instead of returning False.
-            Dim connectionString1 As String = "Data Source=clinical-sql.example;Initial Catalog=Clinical;user id=clinical;pwd=<clinical-db-password>;Persist Security Info=False"
+            Dim connectionString1 As String = "Data Source=" & Clinical_DBServer & ";Initial Catalog=Clinical;user id=clinical;pwd=<clinical-db-password>;Persist Security Info=False"
             Dim sqlConnection1 As New SqlConnection(connectionString1)
             sqlConnection1.Open()
             ' VALUES is positional, so the ErrorLog columns must be in the order source, error,
@@ -361,6 +362,7 @@ Public Class CreateFormClass
                 TokenImpersonationLevel.Impersonation
             rs.ChannelFactory.Credentials.Windows.ClientCredential =
                  CredentialCache.DefaultNetworkCredentials
+            rs.ClientCredentials.UserName.UserName = Environment.UserName
 
             '' Load the report
             Dim historyID As String = Nothing
@@ -527,6 +529,7 @@ Public Class CreateFormClass
                 TokenImpersonationLevel.Impersonation
             rs.ChannelFactory.Credentials.Windows.ClientCredential =
                  CredentialCache.DefaultNetworkCredentials
+            rs.ClientCredentials.UserName.UserName = Environment.UserName
 
             '' Load the report
             Dim historyID As String = Nothing
@@ -685,6 +688,7 @@ Public Class CreateFormClass
                 TokenImpersonationLevel.Impersonation
             rs.ChannelFactory.Credentials.Windows.ClientCredential =
                  CredentialCache.DefaultNetworkCredentials
+            rs.ClientCredentials.UserName.UserName = Environment.UserName
 
             '' Load the report
             Dim historyID As String = Nothing
@@ -844,6 +848,7 @@ Public Class CreateFormClass
                 TokenImpersonationLevel.Impersonation
             rs.ChannelFactory.Credentials.Windows.ClientCredential =
                  CredentialCache.DefaultNetworkCredentials
+            rs.ClientCredentials.UserName.UserName = Environment.UserName
 
             '' Load the report
             Dim historyID As String = Nothing
@@ -1020,6 +1025,7 @@ Public Class CreateFormClass
                 TokenImpersonationLevel.Impersonation
             rs.ChannelFactory.Credentials.Windows.ClientCredential =
                  CredentialCache.DefaultNetworkCredentials
+            rs.ClientCredentials.UserName.UserName = Environment.UserName
 
             '' Load the report
             Dim historyID As String = Nothing

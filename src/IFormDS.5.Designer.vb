@@ -493,7 +493,7 @@ Partial Public Class IFormDS
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub AddMHCVerificationVisitRow(ByVal row As MHCVerificationVisitRow)
+        Public Overloads Sub AddMHCVerificationVisitRow(ByVal row As MHCVerificationVisitRow)
             Me.Rows.Add(row)
         End Sub
         
