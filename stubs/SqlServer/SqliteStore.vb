@@ -32,9 +32,9 @@ Module SqliteStore
     End Function
 
     ''' <summary>
-    ''' Splits a T-SQL batch at semicolons and translates each statement for SQLite: [name] to
-    ''' "name", N'..' to '..', no dbo. prefix, IDENTITY columns, SCOPE_IDENTITY()/@@IDENTITY,
-    ''' GETDATE(), and a positional INSERT gets the column list without the identity column.
+    ''' Splits a T-SQL batch into statements and translates each for SQLite: [name] to "name",
+    ''' N'..' to '..', no dbo. prefix, IDENTITY columns, SCOPE_IDENTITY()/@@IDENTITY, CONVERT,
+    ''' GETDATE(), SELECT TOP n; a positional INSERT gets the column list without the identity.
     ''' </summary>
     Function Statements(sql As String, con As DbConnection) As List(Of String)
         Dim result As New List(Of String), sb As New StringBuilder, i = 0
@@ -56,7 +56,9 @@ Module SqliteStore
             ElseIf (c = "N"c OrElse c = "n"c) AndAlso i + 1 < sql.Length AndAlso sql(i + 1) = "'"c AndAlso
                     (i = 0 OrElse Not (Char.IsLetterOrDigit(sql(i - 1)) OrElse sql(i - 1) = "_"c)) Then
                 i += 1
-            ElseIf c = ";"c Then
+            ElseIf c = ";"c OrElse (c = vbLf AndAlso sb.ToString().TrimEnd(" "c, vbTab(0), vbCr(0)).EndsWith(vbLf) AndAlso
+                    Regex.IsMatch(sql.Substring(i), "^\s*(SELECT|INSERT|UPDATE|DELETE)\b", RegexOptions.IgnoreCase)) Then
+                ' Statements end at a semicolon, or (as LINQ to SQL sends them) at a blank line.
                 result.Add(sb.ToString()) : sb.Clear() : i += 1
             Else
                 sb.Append(c) : i += 1
@@ -70,7 +72,10 @@ Module SqliteStore
         stmt = Regex.Replace(stmt, "(\bdbo|""dbo"")\s*\.\s*", "", RegexOptions.IgnoreCase)
         stmt = Regex.Replace(stmt, "\bINT\s+IDENTITY\s*\(\s*\d+\s*,\s*\d+\s*\)", "INTEGER", RegexOptions.IgnoreCase)
         stmt = Regex.Replace(stmt, "\bSCOPE_IDENTITY\s*\(\s*\)|@@IDENTITY\b", "last_insert_rowid()", RegexOptions.IgnoreCase)
+        stmt = Regex.Replace(stmt, "\bCONVERT\s*\(\s*(\w+)\s*,\s*([^()]*(\([^()]*\))?[^()]*)\)", "CAST($2 AS $1)", RegexOptions.IgnoreCase)
         stmt = Regex.Replace(stmt, "\bGETDATE\s*\(\s*\)", "datetime('now','localtime')", RegexOptions.IgnoreCase)
+        Dim top = Regex.Match(stmt, "^\s*SELECT\s+(DISTINCT\s+)?TOP\s*\(?\s*(\d+)\s*\)?", RegexOptions.IgnoreCase)
+        If top.Success Then stmt = "SELECT " & top.Groups(1).Value & stmt.Substring(top.Length) & " LIMIT " & top.Groups(2).Value
         Dim m = Regex.Match(stmt, "^\s*INSERT\s+INTO\s+(""[^""]+""|\w+)\s+VALUES\b", RegexOptions.IgnoreCase)
         If m.Success Then
             Dim cols As New List(Of String)

@@ -33,7 +33,6 @@ Class TdsSession
                 Dim type As Byte
                 Dim data = ReadMessage(type)
                 If data Is Nothing Then Exit Do
-                Console.WriteLine("DEBUG type " & type & " len " & data.Length)
                 Select Case type
                     Case &H12 : Prelogin()
                     Case &H10 : Login(data)
@@ -78,6 +77,7 @@ Class TdsSession
     ''' <summary>Sends the collected tokens as tabular-result packets of the agreed size.</summary>
     Private Sub Send()
         Dim data = buf.ToArray(), pos = 0, id = 1
+        If data.Length = 0 Then Return
         buf.SetLength(0)
         Do
             Dim n = Math.Min(packetSize - 8, data.Length - pos)
@@ -240,7 +240,7 @@ Class TdsSession
         Console.WriteLine(dbName & ": " & sql & If(params.Count = 0, "", " [" & String.Join(", ", params.Select(Function(p) p.Key & "=" & Convert.ToString(p.Value))) & "]"))
         Try
             For Each stmt In SqliteStore.Statements(sql, db)
-                Dim count As Long
+                Dim count As Long, isSelect = False
                 Using cmd = db.CreateCommand()
                     cmd.CommandText = stmt
                     For Each p In params.Where(Function(x) Regex.IsMatch(stmt, Regex.Escape(x.Key) & "\b", RegexOptions.IgnoreCase))
@@ -250,10 +250,11 @@ Class TdsSession
                         cmd.Parameters.Add(dp)
                     Next
                     Using r = cmd.ExecuteReader()
-                        count = If(r.FieldCount > 0, WriteResult(r), Math.Max(r.RecordsAffected, 0))
+                        isSelect = r.FieldCount > 0
+                        count = If(isSelect, WriteResult(r), Math.Max(r.RecordsAffected, 0))
                     End Using
                 End Using
-                Done(If(inProc, &HFF, &HFD), &H11, count)
+                Done(If(inProc, &HFF, &HFD), &H11, count, If(isSelect, &HC1, 0))
             Next
         Catch ex As Exception
             Dim text = ex.Message.Replace(vbCr, "").Split({vbLf(0)}, StringSplitOptions.RemoveEmptyEntries)
@@ -348,8 +349,9 @@ Class TdsSession
         End Select
     End Sub
 
-    Private Sub Done(token As Integer, status As Integer, count As Long)
-        w.Write(CByte(token)) : w.Write(CUShort(status)) : w.Write(CUShort(0)) : w.Write(count)
+    Private Sub Done(token As Integer, status As Integer, count As Long, Optional command As Integer = 0)
+        ' command &HC1 (SELECT) keeps a result set's row count out of ExecuteNonQuery's total.
+        w.Write(CByte(token)) : w.Write(CUShort(status)) : w.Write(CUShort(command)) : w.Write(count)
     End Sub
 
     Private Sub WriteError(number As Integer, message As String)
