@@ -8,6 +8,7 @@ set -euo pipefail
 root=$(cd "$(dirname "$0")/.." && pwd)
 state=${CREATEPDFFORM_STATE:-/tmp/createpdfform}
 mkdir -p "$state"
+cd "$root"
 
 listening() { (exec 3<>"/dev/tcp/127.0.0.1/$1") 2>/dev/null; }
 wait_for() {
@@ -20,7 +21,7 @@ if ! listening 3306; then
     mariadb-install-db --user=root --datadir="$state/mariadb" --auth-root-authentication-method=normal > "$state/mariadb-install.log"
   fi
   mariadbd --user=root --datadir="$state/mariadb" --socket="$state/mariadb.sock" \
-    --bind-address=127.0.0.1 --port=3306 --skip-name-resolve > "$state/mariadb.log" 2>&1 &
+    --bind-address=127.0.0.1 --port=3306 --skip-name-resolve > "$state/mariadb.log" 2>&1 < /dev/null &
   wait_for 3306
 fi
 if ! mariadb -uroot -h127.0.0.1 -e "USE iformdb" 2>/dev/null; then
@@ -38,13 +39,13 @@ if [ ! -f "$stubs/SqlServer/bin/Debug/net48/SqlServer.exe" ] || [ ! -f "$stubs/W
   dotnet build "$stubs/WebServices/WebServices.vbproj" -nologo -v q >> "$state/build-stubs.log"
 fi
 if ! listening 1433; then
-  (cd "$root" && nohup mono "$stubs/SqlServer/bin/Debug/net48/SqlServer.exe" 1433 "$state/sqlserver" \
+  nohup mono "$stubs/SqlServer/bin/Debug/net48/SqlServer.exe" 1433 "$state/sqlserver" \
     Clinical=src/Database/Clinical.sql FormViewer=src/Database/FormViewer.sql iform_data=src/Database/iform_data.sql \
-    > "$state/sqlserver.log" 2>&1 &)
+    > "$state/sqlserver.log" 2>&1 < /dev/null &
   wait_for 1433
 fi
 if ! listening 8888; then
-  (cd "$root" && nohup mono "$stubs/WebServices/bin/Debug/net48/WebServices.exe" 8888 > "$state/webservices.log" 2>&1 &)
+  nohup mono "$stubs/WebServices/bin/Debug/net48/WebServices.exe" 8888 > "$state/webservices.log" 2>&1 < /dev/null &
   wait_for 8888
 fi
 

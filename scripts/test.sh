@@ -8,7 +8,7 @@ bash "$root/scripts/services.sh"
 cd "$root/tests/bin/Debug/net48"
 log=$(mktemp)
 set +e
-mono xunit.console.exe CreatePdfForm.Tests.dll | tee "$log"
+mono xunit.console.exe CreatePdfForm.Tests.dll -noappdomain | tee "$log"
 rc=${PIPESTATUS[0]}
 set -e
 sed -nE 's/.*Total: ([0-9]+), Errors: ([0-9]+), Failed: ([0-9]+), Skipped: ([0-9]+).*/\1 \2 \3 \4/p' "$log" |
