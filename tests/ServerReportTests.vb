@@ -65,7 +65,7 @@ Public Class ServerReportTests
 
     <Fact>
     Public Sub OldNoLaceRendersItsOwnReport()
-        Dim file = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".pdf")
+        Dim file = NewPdfPath()
         Assert.True(New CreateFormClass().ServerReportExecution_OldNoLace("mhc_health_assessment_form", "53", AssessmentIDs, "7", False, file, False))
         Assert.Contains("Report: /Devel/OldWOL/HAReport ID = 1 IDRS = 6", PdfText(file))
         Assert.Contains("IDM = 7 IDC = 0", PdfText(file))
@@ -77,7 +77,7 @@ Public Class ServerReportTests
     ''' </summary>
     <Fact>
     Public Sub AFailedReportCallIsLoggedAndReturnsFalse()
-        Dim file = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".pdf")
+        Dim file = NewPdfPath()
         Dim clinical = "SELECT COUNT(*) FROM ErrorLog WHERE Source = 'CreatePDFForm: Function ServerReportExecution' AND Error LIKE '%/No/Such/Report%'"
         Dim iformData = "SELECT COUNT(*) FROM ErrorLog WHERE Source = 'ServerReport'"
         Dim before = {CInt(Sql("Clinical", clinical)), CInt(Sql("iform_data", iformData))}

@@ -46,12 +46,16 @@ Module Support
     ''' spaces, or Nothing when it returned False. A True with no file gives "".
     ''' </summary>
     Function Render(ByVal Form As String, ByVal ID As String, Optional ByVal IDs As DataTable = Nothing, Optional ByVal Meds As String = "", Optional ByVal Coded As Boolean = False) As String
-        Dim file = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".pdf")
+        Dim file = NewPdfPath()
         If Not New CreateFormClass().ProcessPremierForms(Form, ID, If(IDs, ReportIDs()), Meds, False, file, Coded) Then
             Assert.False(IO.File.Exists(file))
             Return Nothing
         End If
         Return PdfText(file)
+    End Function
+
+    Function NewPdfPath() As String
+        Return Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".pdf")
     End Function
 
     Function PdfText(ByVal File As String) As String
