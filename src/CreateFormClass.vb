@@ -25,16 +25,16 @@ Public Class CreateFormClass
     Shared iForm_DBServer As String = My.Settings.iForm_DBServer
     Shared iForm_DBPort As String = "3306"
     Shared iForm_DBName As String = "iformdb"
-    Shared iForm_DBUser As String = "iform_user"
-    Shared iForm_DBPass As String = "<iform-db-password>"
+    Shared iForm_DBUser As String = My.Settings.iForm_DBUser
+    Shared iForm_DBPass As String = My.Settings.iForm_DBPass
     Dim Clinical_DBServer As String = My.Settings.Clinical_DBServer
     Dim Clinical_DBName As String = "Clinical"
-    Dim Clinical_DBUser As String = "Clinical"
-    Dim Clinical_DBPass As String = "<clinical-db-password>"
+    Dim Clinical_DBUser As String = My.Settings.Clinical_DBUser
+    Dim Clinical_DBPass As String = My.Settings.Clinical_DBPass
     Dim FV_DBServer As String = My.Settings.FV_DBServer
     Dim FV_DBName As String = "FormViewer"
-    Dim FV_DBUser As String = "Clinical"
-    Dim FV_DBPass As String = "<clinical-db-password>"
+    Dim FV_DBUser As String = My.Settings.FV_DBUser
+    Dim FV_DBPass As String = My.Settings.FV_DBPass
     Dim EmailBody As String = ""
     ' Creates Visit Form from MySQL RNVisitID used to create the pdf.
     ' Is called when a new pdf has to be recreated, for some reason.
@@ -287,15 +287,15 @@ Public Class CreateFormClass
             rs.Render(execHeader, Nothing, format, strDeviceInfo, results, Extension, MimeType, Encoding, Warnings, StreamIDs)
 
 
-            ' File.OpenWrite creates the file if it is absent. An existing file is written from
-            ' offset zero and is not truncated first.
-            Using fs As FileStream = File.OpenWrite(FileLocation)
+            ' File.Create creates the file, or truncates an existing one, so no bytes of an earlier
+            ' file remain after the new PDF.
+            Using fs As FileStream = File.Create(FileLocation)
                 fs.Write(results, 0, results.Length)
             End Using
         Catch ex As Exception
             ' The error entry is written through its own connection. The insert is not guarded, so
             ' a failure while logging propagates to the caller instead of returning False.
-            Dim connectionString1 As String = "Data Source=" & Clinical_DBServer & ";Initial Catalog=Clinical;user id=clinical;pwd=<clinical-db-password>;Persist Security Info=False"
+            Dim connectionString1 As String = "Data Source=" & Clinical_DBServer & ";Initial Catalog=Clinical;user id=" & Clinical_DBUser & ";pwd=" & Clinical_DBPass & ";Persist Security Info=False"
             Dim sqlConnection1 As New SqlConnection(connectionString1)
             sqlConnection1.Open()
             ' VALUES is positional, so the ErrorLog columns must be in the order source, error,
@@ -472,7 +472,7 @@ Public Class CreateFormClass
             rs.Render(execHeader, Nothing, format, strDeviceInfo, results, Extension, MimeType, Encoding, Warnings, StreamIDs)
 
 
-            Using fs As FileStream = File.OpenWrite(FileLocation)
+            Using fs As FileStream = File.Create(FileLocation)
                 fs.Write(results, 0, results.Length)
             End Using
         Catch ex As Exception
@@ -633,7 +633,7 @@ Public Class CreateFormClass
             rs.Render(execHeader, Nothing, format, strDeviceInfo, results, Extension, MimeType, Encoding, Warnings, StreamIDs)
 
 
-            Using fs As FileStream = File.OpenWrite(FileLocation)
+            Using fs As FileStream = File.Create(FileLocation)
                 fs.Write(results, 0, results.Length)
             End Using
         Catch ex As Exception
@@ -792,7 +792,7 @@ Public Class CreateFormClass
             rs.Render(execHeader, Nothing, format, strDeviceInfo, results, Extension, MimeType, Encoding, Warnings, StreamIDs)
 
 
-            Using fs As FileStream = File.OpenWrite(FileLocation)
+            Using fs As FileStream = File.Create(FileLocation)
                 fs.Write(results, 0, results.Length)
             End Using
         Catch ex As Exception
@@ -967,7 +967,7 @@ Public Class CreateFormClass
             rs.Render(execHeader, Nothing, format, strDeviceInfo, results, Extension, MimeType, Encoding, Warnings, StreamIDs)
 
 
-            Using fs As FileStream = File.OpenWrite(FileLocation)
+            Using fs As FileStream = File.Create(FileLocation)
                 fs.Write(results, 0, results.Length)
             End Using
         Catch ex As Exception
@@ -1171,7 +1171,7 @@ Public Class CreateFormClass
             rs.Render(execHeader, Nothing, format, strDeviceInfo, results, Extension, MimeType, Encoding, Warnings, StreamIDs)
 
 
-            Using fs As FileStream = File.OpenWrite(FileLocation)
+            Using fs As FileStream = File.Create(FileLocation)
                 fs.Write(results, 0, results.Length)
             End Using
         Catch ex As Exception
@@ -1198,8 +1198,8 @@ Public Class CreateFormClass
 
         Try
             IDT = iForm_QueryDB(SQL, New MySqlParameter("@ID", ID))
-            ' When there is no row, including after a swallowed query error, rendering is skipped
-            ' and the method still returns True with no file written.
+            ' When there is no row, rendering is skipped and the method still returns True with no
+            ' file written.
             If IDT.Rows.Count > 0 Then
                 Dim row As DataRow = IDT.Rows(0)
                 Dim dts As New IFormDS
@@ -1228,7 +1228,7 @@ Public Class CreateFormClass
                 ' server is involved.
                 Dim results As Byte() = localReport.LocalReport.Render("PDF", Nothing, Nothing, Nothing, Nothing, StreamIds, Warnings)
 
-                Using fs As FileStream = File.OpenWrite(FileLocation)
+                Using fs As FileStream = File.Create(FileLocation)
                     fs.Write(results, 0, results.Length)
                 End Using
             End If
@@ -1277,7 +1277,7 @@ Public Class CreateFormClass
                 Dim StreamIds As String()
                 Dim results As Byte() = localReport.LocalReport.Render("PDF", Nothing, Nothing, Nothing, Nothing, StreamIds, Warnings)
 
-                Using fs As FileStream = File.OpenWrite(FileLocation)
+                Using fs As FileStream = File.Create(FileLocation)
                     fs.Write(results, 0, results.Length)
                 End Using
             End If
@@ -1322,7 +1322,7 @@ Public Class CreateFormClass
                 Dim StreamIds As String()
                 Dim results As Byte() = localReport.LocalReport.Render("PDF", Nothing, Nothing, Nothing, Nothing, StreamIds, Warnings)
 
-                Using fs As FileStream = File.OpenWrite(FileLocation)
+                Using fs As FileStream = File.Create(FileLocation)
                     fs.Write(results, 0, results.Length)
                 End Using
             End If
@@ -1365,7 +1365,7 @@ Public Class CreateFormClass
                 Dim StreamIds As String()
                 Dim results As Byte() = localReport.LocalReport.Render("PDF", Nothing, Nothing, Nothing, Nothing, StreamIds, Warnings)
 
-                Using fs As FileStream = File.OpenWrite(FileLocation)
+                Using fs As FileStream = File.Create(FileLocation)
                     fs.Write(results, 0, results.Length)
                 End Using
             End If
@@ -1415,11 +1415,10 @@ Public Class CreateFormClass
                     Long_Start = row("MODIFIED_LOCATION").ToString.Split(":")(0)
                     Lat_Start = row("MODIFIED_LOCATION").ToString.Split(":")(1)
                     Fulladdress = GetLocation(Long_Start, Lat_Start)
-                    ' GetLocation returns Nothing when it finds no address, and Replace on Nothing
-                    ' throws, so that case also ends in the catch with no PDF. Double quotes are
-                    ' removed because the extracted text begins with the JSON value's opening
-                    ' quote.
-                    Fulladdress = Fulladdress.Replace("""", "")
+                    ' GetLocation returns Nothing when it finds no address; that is stored and
+                    ' shown as an empty address. Double quotes are removed because the extracted
+                    ' text begins with the JSON value's opening quote.
+                    Fulladdress = If(Fulladdress, "").Replace("""", "")
                     updSQL = "Update data2_mhc_verification_form SET [Location Address]=@Address where ID=@ID"
                     ' The address is stored in the form viewer database before the PDF is built,
                     ' so it is saved even if rendering later fails. The helper swallows errors, so
@@ -1446,7 +1445,7 @@ Public Class CreateFormClass
                 Dim StreamIds As String()
                 Dim results As Byte() = localReport.LocalReport.Render("PDF", Nothing, Nothing, Nothing, Nothing, StreamIds, Warnings)
 
-                Using fs As FileStream = File.OpenWrite(FileLocation)
+                Using fs As FileStream = File.Create(FileLocation)
                     fs.Write(results, 0, results.Length)
                 End Using
             End If
@@ -1495,7 +1494,7 @@ Public Class CreateFormClass
                     Long_Start = row("MODIFIED_LOCATION").ToString.Split(":")(0)
                     Lat_Start = row("MODIFIED_LOCATION").ToString.Split(":")(1)
                     Fulladdress = GetLocation(Long_Start, Lat_Start)
-                    Fulladdress = Fulladdress.Replace("""", "")
+                    Fulladdress = If(Fulladdress, "").Replace("""", "")
                     updSQL = "Update data2_uas_verification_form SET [Location Address]=@Address where ID=@ID"
                     Clinical_FV_QueryDB_SingleValue(updSQL, New SqlParameter("@Address", Fulladdress), New SqlParameter("@ID", ID))
                 End If
@@ -1517,7 +1516,7 @@ Public Class CreateFormClass
                 Dim StreamIds As String()
                 Dim results As Byte() = localReport.LocalReport.Render("PDF", Nothing, Nothing, Nothing, Nothing, StreamIds, Warnings)
 
-                Using fs As FileStream = File.OpenWrite(FileLocation)
+                Using fs As FileStream = File.Create(FileLocation)
                     fs.Write(results, 0, results.Length)
                 End Using
             End If
@@ -1607,15 +1606,15 @@ Public Class CreateFormClass
             con.Open()
             da.Fill(QDT)
         Catch ex As Exception
-
+            Throw
         Finally
             con.Close()
         End Try
         Return QDT
     End Function
     ''' <summary>
-    ''' Any open or query error is swallowed and an empty table is returned. Callers therefore
-    ''' cannot tell a failure from a missing row.
+    ''' Any open or query error is thrown on to the caller, so an empty table means no matching
+    ''' row.
     ''' </summary>
     Private Shared Function iForm_QueryDB(ByVal SQL As String, ByVal ParamArray Params() As MySqlParameter) As DataTable
 
@@ -1629,7 +1628,7 @@ Public Class CreateFormClass
             con.Open()
             da.Fill(QDT)
         Catch ex As Exception
-
+            Throw
         Finally
             con.Close()
         End Try

@@ -64,6 +64,37 @@ Public Class ReferralTests
         Assert.Equal(before + 1, CInt(Sql("iform_data", "SELECT COUNT(*) FROM ErrorLog WHERE Source = 'AlphaReferral'")))
     End Sub
 
+    ''' <summary>
+    ''' A render over a larger earlier file, from a local template or from the report server, leaves
+    ''' none of its bytes after the new PDF.
+    ''' </summary>
+    <Theory>
+    <InlineData("swh_referral_form", "Ada Lovelace")>
+    <InlineData("plan_of_care", "VisitID = 9108")>
+    Public Sub ARenderReplacesALargerEarlierFile(ByVal Form As String, ByVal Expected As String)
+        Iform("DELETE FROM _data2_swh_referral_form WHERE ID = 9108")
+        Iform("INSERT INTO _data2_swh_referral_form (ID, name_please_print_your_first_and_last_name, MODIFIED_DEVICE_ID) VALUES (9108, 'Ada Lovelace', 'ipad-7')")
+        Dim file = NewPdfPath()
+        IO.File.WriteAllText(file, New String("x"c, 1000000))
+        Assert.True(New CreateFormClass().ProcessPremierForms(Form, "9108", ReportIDs(), "", False, file, False))
+        Assert.EndsWith("%%EOF", IO.File.ReadAllText(file).TrimEnd())
+        Assert.Contains(Expected, PdfText(file))
+    End Sub
+
+    ''' <summary>An unreachable iForm database is a failure, not a missing record: False, and no file.</summary>
+    <Fact>
+    Public Sub AnUnreachableFormsDatabaseGivesFalse()
+        Iform("DELETE FROM _data2_swh_referral_form WHERE ID = 9109")
+        Iform("INSERT INTO _data2_swh_referral_form (ID, name_please_print_your_first_and_last_name, MODIFIED_DEVICE_ID) VALUES (9109, 'Ada Lovelace', 'ipad-7')")
+        Dim port = GetType(CreateFormClass).GetField("iForm_DBPort", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        port.SetValue(Nothing, "1")
+        Try
+            Assert.Null(Render("swh_referral_form", "9109"))
+        Finally
+            port.SetValue(Nothing, "3306")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub AnUnknownFormNameGivesFalseAndNoFile()
         Assert.Null(Render("no_such_form", "1"))

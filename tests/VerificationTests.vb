@@ -24,15 +24,16 @@ Public Class VerificationTests
         Assert.Contains("AB12345C", text)
     End Sub
 
-    ''' <summary>"Server" or no location skips the lookup; a location with no place near fails the form.</summary>
+    ''' <summary>"Server" or no location skips the lookup; a location with no place near stores an empty address. Each renders the form.</summary>
     <Theory>
-    <InlineData("Server", True)>
-    <InlineData("", True)>
-    <InlineData("-45.0:170.0", False)>
-    Public Sub WithoutAPlaceTheAddressIsNotStored(ByVal Location As String, ByVal Rendered As Boolean)
-        Record("mhc_verification_form", 62, Location)
-        Dim text = Render("mhc_verification_form", "62")
-        Assert.Equal(Rendered, text IsNot Nothing)
-        Assert.Equal("not looked up", Sql("FormViewer", "SELECT [Location Address] FROM data2_mhc_verification_form WHERE ID = 62"))
+    <InlineData("mhc_verification_form", "Server", "not looked up")>
+    <InlineData("mhc_verification_form", "", "not looked up")>
+    <InlineData("mhc_verification_form", "-45.0:170.0", "")>
+    <InlineData("uas_verification_form", "-45.0:170.0", "")>
+    Public Sub WithoutAPlaceTheFormRendersWithNoAddress(ByVal Form As String, ByVal Location As String, ByVal Stored As String)
+        Record(Form, 62, Location)
+        Dim text = Render(Form, "62")
+        Assert.Contains("Florence", text)
+        Assert.Equal(Stored, Sql("FormViewer", "SELECT [Location Address] FROM data2_" & Form & " WHERE ID = 62"))
     End Sub
 End Class

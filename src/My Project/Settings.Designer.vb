@@ -56,6 +56,60 @@ Namespace My
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("iform_user")>
+        Public ReadOnly Property iForm_DBUser() As String
+            Get
+                Return CType(Me("iForm_DBUser"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("<iform-db-password>")>
+        Public ReadOnly Property iForm_DBPass() As String
+            Get
+                Return CType(Me("iForm_DBPass"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("Clinical")>
+        Public ReadOnly Property Clinical_DBUser() As String
+            Get
+                Return CType(Me("Clinical_DBUser"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("<clinical-db-password>")>
+        Public ReadOnly Property Clinical_DBPass() As String
+            Get
+                Return CType(Me("Clinical_DBPass"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("Clinical")>
+        Public ReadOnly Property FV_DBUser() As String
+            Get
+                Return CType(Me("FV_DBUser"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("<clinical-db-password>")>
+        Public ReadOnly Property FV_DBPass() As String
+            Get
+                Return CType(Me("FV_DBPass"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=clinical-sql.example;Initial Catalog=iform_data;user id=clinical;pwd=<clinical-db-password>")>
         Public ReadOnly Property iform_dataConnectionString() As String
