@@ -87,11 +87,12 @@ Public Class ReferralTests
         Iform("DELETE FROM _data2_swh_referral_form WHERE ID = 9109")
         Iform("INSERT INTO _data2_swh_referral_form (ID, name_please_print_your_first_and_last_name, MODIFIED_DEVICE_ID) VALUES (9109, 'Ada Lovelace', 'ipad-7')")
         Dim port = GetType(CreateFormClass).GetField("iForm_DBPort", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        Dim reachable = port.GetValue(Nothing)
         port.SetValue(Nothing, "1")
         Try
             Assert.Null(Render("swh_referral_form", "9109"))
         Finally
-            port.SetValue(Nothing, "3306")
+            port.SetValue(Nothing, reachable)
         End Try
     End Sub
 
