@@ -221,9 +221,6 @@ Public Class CreateFormClass
             rs.ClientCredentials.UserName.UserName = Environment.UserName
 
             '' Load the report
-            Dim historyID As String = Nothing
-            Dim reportPath As String
-            Dim parameters() As Microsoft.Reporting.WebForms.ReportParameter
             Dim execInfo = New CreatePdfForm.ReportExecution.ExecutionInfo()
             Dim execHeader As CreatePdfForm.ReportExecution.ExecutionHeader
             Dim trustedUserHeader As CreatePdfForm.ReportExecution.TrustedUserHeader = New CreatePdfForm.ReportExecution.TrustedUserHeader()
@@ -365,9 +362,6 @@ Public Class CreateFormClass
             rs.ClientCredentials.UserName.UserName = Environment.UserName
 
             '' Load the report
-            Dim historyID As String = Nothing
-            Dim reportPath As String
-            Dim parameters() As Microsoft.Reporting.WebForms.ReportParameter
             Dim execInfo = New CreatePdfForm.ReportExecution.ExecutionInfo()
             Dim execHeader As CreatePdfForm.ReportExecution.ExecutionHeader
             Dim trustedUserHeader As CreatePdfForm.ReportExecution.TrustedUserHeader = New CreatePdfForm.ReportExecution.TrustedUserHeader()
@@ -532,9 +526,6 @@ Public Class CreateFormClass
             rs.ClientCredentials.UserName.UserName = Environment.UserName
 
             '' Load the report
-            Dim historyID As String = Nothing
-            Dim reportPath As String
-            Dim parameters() As Microsoft.Reporting.WebForms.ReportParameter
             Dim execInfo = New CreatePdfForm.ReportExecution.ExecutionInfo()
             Dim execHeader As CreatePdfForm.ReportExecution.ExecutionHeader
             Dim trustedUserHeader As CreatePdfForm.ReportExecution.TrustedUserHeader = New CreatePdfForm.ReportExecution.TrustedUserHeader()
@@ -691,9 +682,6 @@ Public Class CreateFormClass
             rs.ClientCredentials.UserName.UserName = Environment.UserName
 
             '' Load the report
-            Dim historyID As String = Nothing
-            Dim reportPath As String
-            Dim parameters() As Microsoft.Reporting.WebForms.ReportParameter
             Dim execInfo = New CreatePdfForm.ReportExecution.ExecutionInfo()
             Dim execHeader As CreatePdfForm.ReportExecution.ExecutionHeader
             Dim trustedUserHeader As CreatePdfForm.ReportExecution.TrustedUserHeader = New CreatePdfForm.ReportExecution.TrustedUserHeader()
@@ -851,9 +839,6 @@ Public Class CreateFormClass
             rs.ClientCredentials.UserName.UserName = Environment.UserName
 
             '' Load the report
-            Dim historyID As String = Nothing
-            Dim reportPath As String
-            Dim parameters() As Microsoft.Reporting.WebForms.ReportParameter
             Dim execInfo = New CreatePdfForm.ReportExecution.ExecutionInfo()
             Dim execHeader As CreatePdfForm.ReportExecution.ExecutionHeader
             Dim trustedUserHeader As CreatePdfForm.ReportExecution.TrustedUserHeader = New CreatePdfForm.ReportExecution.TrustedUserHeader()
@@ -1028,9 +1013,6 @@ Public Class CreateFormClass
             rs.ClientCredentials.UserName.UserName = Environment.UserName
 
             '' Load the report
-            Dim historyID As String = Nothing
-            Dim reportPath As String
-            Dim parameters() As Microsoft.Reporting.WebForms.ReportParameter
             Dim execInfo = New CreatePdfForm.ReportExecution.ExecutionInfo()
             Dim execHeader As CreatePdfForm.ReportExecution.ExecutionHeader
             Dim trustedUserHeader As CreatePdfForm.ReportExecution.TrustedUserHeader = New CreatePdfForm.ReportExecution.TrustedUserHeader()

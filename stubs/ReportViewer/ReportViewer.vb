@@ -21,10 +21,6 @@ Namespace Microsoft.Reporting.WebForms
         End Sub
     End Class
 
-    ''' <summary>Declared by the caller's code but never filled.</summary>
-    Public Class ReportParameter
-    End Class
-
     ''' <summary>A rendering warning; this renderer reports none.</summary>
     Public Class Warning
     End Class
