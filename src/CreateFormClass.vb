@@ -46,8 +46,8 @@ Public Class CreateFormClass
     ''' </summary>
     Function ProcessPremierForms(ByVal Form As String, ByVal MySqlRN As String, ByVal ReportIDs As DataTable, ByVal Meds As String, ByVal DeviceInitiated As Boolean, ByVal FileLocation As String, ByVal Coded As Boolean) As Boolean
         Dim bReport As Boolean = False
-        Dim MeddId As String = ""
-        Dim TableName As String = ""
+        Dim FormDefinitionSQL As String = ""
+        Dim VisitDateSQL As String = ""
         ' Form names are compared in lower case. A name that matches no case leaves bReport False,
         ' and no PDF is written.
         Select Case Form.ToLower
@@ -103,15 +103,15 @@ Public Class CreateFormClass
                 ' Both queries are keyed by the MySQL visit ID and restricted to FormID 95. The
                 ' first yields the form definition ID and the second the time used as the visit
                 ' date.
-                MeddId = "select C.FormDefinitionID from RNVisits_processed A INNER JOIN ScheduleOfVisits B ON A.MatchedToRNVisitID=B.MasterRNVisitIDCreated INNER JOIN ScheduleOfVisits_Forms C ON B.ID=C.ScheduleOfVisitID where A.MySQL_RNVisitID in(@RNVisitID) and FormID in(95)"
-                TableName = "select A.InsertedOn from RNVisits_processed A INNER JOIN ScheduleOfVisits B ON A.MatchedToRNVisitID=B.MasterRNVisitIDCreated INNER JOIN ScheduleOfVisits_Forms C ON B.ID=C.ScheduleOfVisitID where A.MySQL_RNVisitID in(@RNVisitID) and FormID in(95)"
+                FormDefinitionSQL = "select C.FormDefinitionID from RNVisits_processed A INNER JOIN ScheduleOfVisits B ON A.MatchedToRNVisitID=B.MasterRNVisitIDCreated INNER JOIN ScheduleOfVisits_Forms C ON B.ID=C.ScheduleOfVisitID where A.MySQL_RNVisitID in(@RNVisitID) and FormID in(95)"
+                VisitDateSQL = "select A.InsertedOn from RNVisits_processed A INNER JOIN ScheduleOfVisits B ON A.MatchedToRNVisitID=B.MasterRNVisitIDCreated INNER JOIN ScheduleOfVisits_Forms C ON B.ID=C.ScheduleOfVisitID where A.MySQL_RNVisitID in(@RNVisitID) and FormID in(95)"
                 ' If() turns a Nothing visit ID into an empty string, so the parameter always
                 ' carries a value.
-                Dim FormDefinitionID = Clinical_QueryDB_SingleValue(MeddId, New SqlParameter("@RNVisitID", If(MySqlRN, "")))
+                Dim FormDefinitionID = Clinical_QueryDB_SingleValue(FormDefinitionSQL, New SqlParameter("@RNVisitID", If(MySqlRN, "")))
                 ' The visit date is the InsertedOn time of the processed visit. A failed query
                 ' makes the helper return an empty string, Convert.ToDateTime then throws, and
                 ' nothing in this method catches it.
-                Dim VisitDate As Date = Convert.ToDateTime(Clinical_QueryDB_SingleValue(TableName, New SqlParameter("@RNVisitID", If(MySqlRN, ""))))
+                Dim VisitDate As Date = Convert.ToDateTime(Clinical_QueryDB_SingleValue(VisitDateSQL, New SqlParameter("@RNVisitID", If(MySqlRN, ""))))
                 ' The definition ID is checked first, so a value of 543 or more picks the new
                 ' layout whatever the visit date. Only below that does the cut-over date choose
                 ' between the two older layouts.
@@ -157,32 +157,32 @@ Public Class CreateFormClass
     ''' </summary>
     Function ServerReportExecution(ByVal Form As String, ByVal MySqlRN As String, ByVal ReportIDs As DataTable, ByVal Meds As String, ByVal DeviceInitiated As Boolean, ByVal FileLocation As String, ByVal Reppath As String, ByVal VisitType As String) As Boolean
         Dim argCount As Integer = 0
-        Dim reppath1 As String = ""
+        Dim rLocation As String = ""
         If VisitType = "1" Then
             argCount = 2
-            reppath1 = "/Devel/LHCSA/LHCSA"
+            rLocation = "/Devel/LHCSA/LHCSA"
 
         ElseIf VisitType = "2" Then
             argCount = 1
-            reppath1 = "/Devel/Illinois/IllinoisQuarterly"
+            rLocation = "/Devel/Illinois/IllinoisQuarterly"
         ElseIf VisitType = "3" Then
             argCount = 1
-            reppath1 = "/Devel/Illinois/IllinoisMonthly"
+            rLocation = "/Devel/Illinois/IllinoisMonthly"
         ElseIf VisitType = "4" Then
             argCount = 1
-            reppath1 = "/Devel/Illinois/IllinoisAnnual"
+            rLocation = "/Devel/Illinois/IllinoisAnnual"
         ElseIf VisitType = "5" Then
             argCount = 1
-            reppath1 = "/Devel/Illinois/IllinoisSemiAnnual"
+            rLocation = "/Devel/Illinois/IllinoisSemiAnnual"
         ElseIf VisitType = "6" Then
             argCount = 1
-            reppath1 = "/Devel/Illinois/IllinoisQuarterlyCareConference"
+            rLocation = "/Devel/Illinois/IllinoisQuarterlyCareConference"
         ElseIf VisitType = "7" Then
             argCount = 1
-            reppath1 = "/Devel/Illinois/IllinoisHomeMaker"
+            rLocation = "/Devel/Illinois/IllinoisHomeMaker"
         ElseIf VisitType = "100" Then
             argCount = 1
-            reppath1 = Reppath
+            rLocation = Reppath
         End If
 
 
@@ -229,7 +229,7 @@ Public Class CreateFormClass
             execHeader = New CreatePdfForm.ReportExecution.ExecutionHeader()
             ' LoadReport opens an execution on the server for the given path. An unknown VisitType
             ' leaves the path empty.
-            rs.LoadReport(trustedUserHeader, reppath1, Nothing, serInfo, execInfo)
+            rs.LoadReport(trustedUserHeader, rLocation, Nothing, serInfo, execInfo)
             ' SetExecutionParameters and Render act on the execution named in this header, so the
             ' ID must be copied before either call.
             execHeader.ExecutionID = execInfo.ExecutionID
@@ -1450,7 +1450,7 @@ Public Class CreateFormClass
     ''' the patient's birth date.
     ''' </summary>
     Function UASVerificationVisitForm(ByVal ID As String, ByVal FileLocation As String)
-        Dim TCMT As DataTable
+        Dim IDT As DataTable
         Dim Long_Start As String = ""
         Dim Lat_Start As String = ""
         Dim Fulladdress As String = ""
@@ -1462,9 +1462,9 @@ Public Class CreateFormClass
         "CREATED_LOCATION,MODIFIED_LOCATION " &
         "FROM _data2_uas_verification_form where MODIFIED_DEVICE_ID <> 'api' and ID = @ID limit 1000"
         Try
-            TCMT = iForm_QueryDB(SQL, New MySqlParameter("@ID", ID))
-            If TCMT.Rows.Count > 0 Then
-                Dim row As DataRow = TCMT.Rows(0)
+            IDT = iForm_QueryDB(SQL, New MySqlParameter("@ID", ID))
+            If IDT.Rows.Count > 0 Then
+                Dim row As DataRow = IDT.Rows(0)
                 Dim dts As New IFormDS
                 ' The location handling is the same as in MHCVerificationVisitForm, including the
                 ' colon split and storing the address first.
@@ -1546,18 +1546,18 @@ Public Class CreateFormClass
             ' A response without formatted_address, such as a ZERO_RESULTS reply, leaves
             ' FinalAddress as Nothing.
             If ReturnString.Contains("formatted_address") Then
-                Dim fAC1 As Integer = ReturnString.IndexOf("formatted_address")
-                Dim fAC2 As Integer = ReturnString.IndexOf(", USA")
+                Dim AddressIndex As Integer = ReturnString.IndexOf("formatted_address")
+                Dim USAIndex As Integer = ReturnString.IndexOf(", USA")
                 ' The offset 21 is the 17 characters of formatted_address plus four more. With a
                 ' response spaced as "formatted_address" : "<street>, <city>, USA", the substring
                 ' starts at the value's opening quote, and the callers strip that quote later.
-                Dim stLen As String = ReturnString.Substring(fAC1 + 21)
-                Dim stLen2 As String = ReturnString.Substring(fAC2)
+                Dim FromAddress As String = ReturnString.Substring(AddressIndex + 21)
+                Dim FromUSA As String = ReturnString.Substring(USAIndex)
                 ' Everything from the first ", USA" to the end is removed, which leaves the first
                 ' result's address. From the example above this gives "<street>, <city>. If the
                 ' response has no ", USA", IndexOf gives -1, Substring throws, and the method
                 ' returns Nothing.
-                FinalAddress = stLen.Replace(stLen2, "")
+                FinalAddress = FromAddress.Replace(FromUSA, "")
                 Console.WriteLine(FinalAddress)
             End If
 
